@@ -1,0 +1,442 @@
+Public Class Form1
+
+    Dim w, p As String
+    Dim a, b, c, d, f, s1, s2, s3, s4, s5, t, t1, sp As Integer
+
+    ''' <summary>
+    ''' Starts a game by showing the rounds, unlocking every answer control and starting the
+    ''' one-second clock.
+    ''' </summary>
+    Private Sub bt01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt01.Click
+        ' BackgroundLoop repeats the sound until another Audio.Play or Audio.Stop call.
+        My.Computer.Audio.Play(My.Resources.telbedor, AudioPlayMode.BackgroundLoop)
+        TabControl1.Visible = True
+        rb11.Enabled = True
+        rb12.Enabled = True
+        rb13.Enabled = True
+        rb14.Enabled = True
+        rb21.Enabled = True
+        rb22.Enabled = True
+        rb23.Enabled = True
+        rb24.Enabled = True
+        rb51.Enabled = True
+        rb52.Enabled = True
+        rb53.Enabled = True
+        rb54.Enabled = True
+        tb3.Enabled = True
+        tb4.Enabled = True
+        bt1.Enabled = True
+        bt2.Enabled = True
+        bt3.Enabled = True
+        bt4.Enabled = True
+        bt5.Enabled = True
+        ' t and t1 are not reset here, so enabling the timer continues from the current count.
+        Timer1.Enabled = True
+    End Sub
+
+    Private Sub bt0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub bt1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt1.Click
+        ' Hiding bt1 means the question is drawn once per game, so a stays fixed until the confirm
+        ' click reads it.
+        bt1.Visible = False
+        bt11.Visible = True
+        lb1.Visible = True
+        lb11.Visible = True
+        rb11.Visible = True
+        rb12.Visible = True
+        rb13.Visible = True
+        rb14.Visible = True
+        ' Randomize seeds Rnd from the system timer, so each game draws a different question.
+        Randomize()
+        ' Int(n * Rnd()) + 1 gives a whole number from 1 to n. For example, Rnd = 0.99 gives
+        ' Int(2.97) + 1 = 3. The branches below must cover exactly 1 to 3.
+        a = Int(3 * Rnd()) + 1
+        If a = 1 Then
+            lb1.Text = "烏龜的心長得像什麼?"
+            rb11.Text = "人參"
+            rb12.Text = "龜"
+            rb13.Text = "箭"
+            rb14.Text = "龜是沒有心的"
+            ' w is shared by all rounds and each round start overwrites it. Every hint label
+            ' therefore shows the hint of the round started most recently.
+            w = "與成語有關。"
+        ElseIf a = 2 Then
+            lb1.Text = "一面打牌,一面捉象棋的高手。(猜中國歷史人物)"
+            rb11.Text = "朱元璋"
+            rb12.Text = "李煜"
+            rb13.Text = "曹植"
+            rb14.Text = "諸葛亮"
+            w = "打牌和捉象棋會點？"
+        Else
+            lb1.Text = "小瑪和小亞都相信小何。(猜一河流名稱) "
+            rb11.Text = "恆河"
+            rb12.Text = "亞馬遜河"
+            rb13.Text = "黃河"
+            rb14.Text = "尼羅河"
+            w = "記唔記得喜瑪拉雅山？"
+        End If
+
+    End Sub
+
+    Private Sub lb11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb11.Click
+        lb11.Text = w
+
+    End Sub
+
+    Private Sub bt11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt11.Click
+        ' Each round scores 0 or 1, which keeps the total sp between 0 and 5.
+        s1 = 0
+        ' The answer key is a = 1 → rb13, 2 → rb11, 3 → rb12. If an option text in bt1_Click
+        ' moves, this table must move with it.
+        If a = 1 And rb13.Checked = True Then
+            s1 = s1 + 1
+
+        ElseIf a = 2 And rb11.Checked = True Then
+            s1 = s1 + 1
+        ElseIf a = 3 And rb12.Checked = True Then
+            s1 = s1 + 1
+        Else
+            s1 = 0
+        End If
+        Label1.Text = s1
+        rb11.Enabled = False
+        rb12.Enabled = False
+        rb13.Enabled = False
+        rb14.Enabled = False
+
+        MsgBox("答案已提交" & vbCr & "請到下一環節", MsgBoxStyle.OkOnly, "幫助")
+
+    End Sub
+
+    Private Sub bt2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt2.Click
+        bt2.Visible = False
+        bt21.Visible = True
+        lb2.Visible = True
+        lb21.Visible = True
+        rb21.Visible = True
+        rb22.Visible = True
+        rb23.Visible = True
+        rb24.Visible = True
+        Randomize()
+        b = Int(4 * Rnd()) + 1
+        If b = 1 Then
+            lb2.Text = "潮州二胡 -- "
+            rb21.Text = "自己顧自己"
+            rb22.Text = "嘈吵"
+            rb23.Text = "潮爆"
+            rb24.Text = "不用顧我們"
+            w = "在別人眼中，二胡是... ..."
+        ElseIf b = 2 Then
+            lb2.Text = "濕水棉花 --"
+            rb21.Text = "彈得起"
+            rb22.Text = "冇得彈"
+            rb23.Text = "飄得起"
+            rb24.Text = "冇得頂"
+            w = "棉花濕左會... ..."
+        ElseIf b = 3 Then
+            lb2.Text = "半天雲裏吊口袋 --"
+            rb21.Text = "裝瘋"
+            rb22.Text = "扮傻"
+            rb23.Text = "下雨"
+            rb24.Text = "冇暈"
+            w = "天空雲裏有... ..."
+        Else
+            lb2.Text = "一頭栽到炭堆裏 --"
+            rb21.Text = "自找苦吃"
+            rb22.Text = "討好不了"
+            rb23.Text = "走運了"
+            rb24.Text = "霉到頂"
+            w = "炭，即是... ..."
+        End If
+
+    End Sub
+
+    Private Sub lb21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb21.Click
+        lb21.Text = w
+
+    End Sub
+
+    Private Sub bt21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt21.Click
+        s2 = 0
+        ' The answer key is b = 1 and 3 → rb21, 2 → rb22, 4 → rb24.
+        If b = 1 And rb21.Checked = True Then
+            s2 = s2 + 1
+        ElseIf b = 2 And rb22.Checked = True Then
+            s2 = s2 + 1
+        ElseIf b = 3 And rb21.Checked = True Then
+            s2 = s2 + 1
+        ElseIf b = 4 And rb24.Checked = True Then
+            s2 = s2 + 1
+        Else
+            s2 = 0
+        End If
+        Label2.Text = s2
+        rb21.Enabled = False
+        rb22.Enabled = False
+        rb23.Enabled = False
+        rb24.Enabled = False
+
+        MsgBox("答案已提交" & vbCr & "請到下一環節", MsgBoxStyle.OkOnly, "幫助")
+
+    End Sub
+
+    Private Sub bt3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt3.Click
+        bt3.Visible = False
+        bt31.Visible = True
+        lb3.Visible = True
+        lb31.Visible = True
+        tb3.Visible = True
+        Randomize()
+        c = Int(4 * Rnd()) + 1
+        If c = 1 Then
+            lb3.Text = "千連田土連田。(猜一中文字)  "
+            w = "這是一個連體字。"
+        ElseIf c = 2 Then
+            lb3.Text = "真丟人。(猜一中文字)"
+            w = "丟=失去?"
+        ElseIf c = 3 Then
+            lb3.Text = "田中。(猜一中文字)"
+            w = "田的中央?"
+        Else
+            lb3.Text = "一點一橫長，兩人站中央，十字來墊底，非相也非將。(猜一中文字)"
+            w = "這在象棋中也有。"
+        End If
+    End Sub
+
+    Private Sub lb31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb31.Click
+        lb31.Text = w
+    End Sub
+
+    Private Sub bt31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt31.Click
+        s3 = 0
+
+        ' This is an exact string match. tb3 is multiline, so a trailing line break or space makes
+        ' the answer count as wrong.
+        If c = 1 And tb3.Text = "重" Then
+            s3 = s3 + 1
+        ElseIf c = 2 And tb3.Text = "直" Then
+            s3 = s3 + 1
+        ElseIf c = 3 And tb3.Text = "十" Then
+            s3 = s3 + 1
+        ElseIf c = 4 And tb3.Text = "卒" Then
+            s3 = s3 + 1
+        Else
+            s3 = 0
+        End If
+        Label3.Text = s3
+        tb3.Enabled = False
+
+        MsgBox("答案已提交" & vbCr & "請到下一環節", MsgBoxStyle.OkOnly, "幫助")
+    End Sub
+
+    Private Sub bt5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt5.Click
+        bt5.Visible = False
+        bt51.Visible = True
+        lb5.Visible = True
+        rb51.Visible = True
+        rb52.Visible = True
+        rb53.Visible = True
+        rb54.Visible = True
+        Randomize()
+        f = Int(5 * Rnd()) + 1
+        If f = 1 Then
+            lb5.Text = "一對天竺鼠每兩個月生一對小天竺鼠，那麼一隻天竺鼠每四個月可以生幾隻天竺鼠？ "
+            rb51.Text = "0隻"
+            rb52.Text = "2隻"
+            rb53.Text = "4隻"
+            rb54.Text = "8隻"
+        ElseIf f = 2 Then
+            lb5.Text = "工人在前院挖了一個大洞，長四公尺、寬三公尺、深三公尺，那麼裡面有多少立方公尺的土？"
+            rb51.Text = "36立方公尺"
+            rb52.Text = "12立方公尺"
+            rb53.Text = "9立方公尺"
+            rb54.Text = "0立方公尺"
+        ElseIf f = 3 Then
+            lb5.Text = "中國人吃的飯多還是日本人吃的飯多？"
+            rb51.Text = "日本人"
+            rb52.Text = "中國人"
+            rb53.Text = "都一樣"
+            rb54.Text = "不知道"
+        ElseIf f = 4 Then
+            lb5.Text = "中國古代封建帝王往往有自己的「年號」，下列那個是正確的年號？"
+            rb51.Text = "秦始皇"
+            rb52.Text = "明太祖"
+            rb53.Text = "清朝光緒"
+            rb54.Text = "北魏孝文帝"
+        Else
+            ' vbCr puts the passage and the question on separate lines in lb5.
+            lb5.Text = "春秋晚期，鄭國的執政大夫將刑法鑄於銅鼎，公布使國人周知。此舉引發晉國貴族之疑慮，認為人民可有法律做為靠山，據此爭取自身權益。" & vbCr & "鄭國的改革與晉國貴族的疑慮，說明了當時社會的哪種現象？"
+            rb51.Text = "平民興起漸成為國家中堅力量。"
+            rb52.Text = "政府的行政權萎縮，民權增強。"
+            rb53.Text = "貴族立法鎮壓百姓以維護封建。"
+            rb54.Text = "司法解釋與裁量改由人民主導。"
+        End If
+
+    End Sub
+
+    Private Sub bt51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt51.Click
+        s5 = 0
+        ' The answer key is f = 1 and 5 → rb51, 2 → rb54, 3 → rb52, 4 → rb53.
+        If f = 1 And rb51.Checked = True Then
+            s5 = s5 + 1
+        ElseIf f = 2 And rb54.Checked = True Then
+            s5 = s5 + 1
+        ElseIf f = 3 And rb52.Checked = True Then
+            s5 = s5 + 1
+        ElseIf f = 4 And rb53.Checked = True Then
+            s5 = s5 + 1
+        ElseIf f = 5 And rb51.Checked = True Then
+            s5 = s5 + 1
+        Else
+            s5 = 0
+        End If
+        Label5.Text = s5
+        rb51.Enabled = False
+        rb52.Enabled = False
+        rb53.Enabled = False
+        rb54.Enabled = False
+
+        MsgBox("答案已提交" & vbCr & "請到下一環節", MsgBoxStyle.OkOnly, "幫助")
+        ' bt6 starts disabled, so the result can be shown only after this round is confirmed.
+        bt6.Enabled = True
+    End Sub
+
+    Private Sub bt4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt4.Click
+        bt4.Visible = False
+        bt41.Visible = True
+        lb4.Visible = True
+        lb41.Visible = True
+        tb4.Visible = True
+        Randomize()
+        d = Int(5 * Rnd()) + 1
+        If d = 1 Then
+            lb4.Text = "數字3在路上走呀走，翻了一個跟斗，又接著翻了一個。(猜一成語)  "
+            w = "重點是「翻」。"
+        ElseIf d = 2 Then
+            lb4.Text = "聾。(猜一成語)"
+            w = "聾=聽不見?"
+        ElseIf d = 3 Then
+            lb4.Text = "愚公之家。(猜一成語)"
+            w = "想起《愚公移山》。"
+        ElseIf d = 4 Then
+            lb4.Text = "不考慮中間。(猜一成語)"
+            w = "不考慮中間，就是只考慮... ..."
+        Else
+            lb4.Text = "廣東人唱京劇。(猜一成語)"
+            w = "聲音和聲調?"
+        End If
+
+    End Sub
+
+    Private Sub lb41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb41.Click
+        lb41.Text = w
+    End Sub
+
+    Private Sub bt41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt41.Click
+        s4 = 0
+
+        ' This uses the same exact match as round three, so the idiom must be typed with no extra
+        ' spaces or line breaks.
+        If d = 1 And tb4.Text = "三番兩次" Then
+            s4 = s4 + 1
+        ElseIf d = 2 And tb4.Text = "充耳不聞" Then
+            s4 = s4 + 1
+        ElseIf d = 3 And tb4.Text = "開門見山" Then
+            s4 = s4 + 1
+        ElseIf d = 4 And tb4.Text = "瞻前顧後" Then
+            s4 = s4 + 1
+        ElseIf d = 5 And tb4.Text = "南腔北調" Then
+            s4 = s4 + 1
+        Else
+            s4 = 0
+        End If
+        Label4.Text = s4
+        tb4.Enabled = False
+
+        MsgBox("答案已提交" & vbCr & "請到下一環節", MsgBoxStyle.OkOnly, "幫助")
+
+    End Sub
+
+    Private Sub 遊戲說明ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 遊戲說明ToolStripMenuItem.Click
+        MsgBox("這是一個問答遊戲" & vbCr & "遊戲分為五個部分，每部分一條問題" & vbCr & "按確定後答案不能更改" & vbCr & "限時兩分鐘" & vbCr & "努力爭取高分吧 ！", MsgBoxStyle.OkOnly, "遊戲說明")
+
+    End Sub
+
+    Private Sub 結束遊戲ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 結束遊戲ToolStripMenuItem.Click
+        Close()
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ' Both labels show the count before it is incremented, so the display runs one second
+        ' behind t.
+        Label0.Text = t1
+        Label01.Text = t
+        t = t + 1
+        ' The time-out check is an ElseIf, so it runs only on a tick where t did not just wrap.
+        ' Ticks 60 and 120 wrap t to 0 and raise t1 to 1 and then 2. Tick 121 moves t to 1 and
+        ' ends the game, about 121 seconds after the start.
+        If t = 60 Then
+            t = 0
+            t1 = t1 + 1
+        ElseIf t1 = 2 Then
+            rb11.Enabled = False
+            rb12.Enabled = False
+            rb13.Enabled = False
+            rb14.Enabled = False
+            rb21.Enabled = False
+            rb22.Enabled = False
+            rb23.Enabled = False
+            rb24.Enabled = False
+            rb51.Enabled = False
+            rb52.Enabled = False
+            rb53.Enabled = False
+            rb54.Enabled = False
+            tb3.Enabled = False
+            tb4.Enabled = False
+            bt1.Enabled = False
+            bt2.Enabled = False
+            bt3.Enabled = False
+            bt4.Enabled = False
+            bt5.Enabled = False
+            ' The timer is stopped before the modal box. While a MsgBox is open, the message loop
+            ' still delivers Tick events, so a running timer would keep re-entering this branch.
+            Timer1.Stop()
+            MsgBox("時間到", MsgBoxStyle.OkOnly, "幫助")
+
+        End If
+    End Sub
+
+    Private Sub bt6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt6.Click
+        ' Stopping first keeps the clock from ticking, or timing out, while the score box is open.
+        Timer1.Stop()
+        ' A round that was never confirmed adds its default score of 0. For example, rounds 1, 3
+        ' and 5 right gives sp = 3.
+        sp = s1 + s2 + s3 + s4 + s5
+        If sp = 0 Then
+            p = "你的運氣和智力都不太好，請再接再厲！"
+        ElseIf sp = 1 Then
+            p = "你有少少運氣，希望下一次能做得更好！"
+        ElseIf sp = 2 Then
+            p = "你運氣和智力都有，但仍是不足，請再加把勁！"
+        ElseIf sp = 3 Then
+            p = "你的運氣和智力都不錯，請向高分邁進！"
+        ElseIf sp = 4 Then
+            p = "離勝利只有一步之遙，你還欠缺少少運氣，請加油！"
+        Else
+            p = "恭喜你獲得滿分，但請不要自滿，期待你更上一層樓！！！"
+        End If
+        MsgBox("你答對了" & sp & "題" & vbCr & p, MsgBoxStyle.OkOnly, "成績")
+        bt61.Visible = True
+        bt01.Enabled = False
+        ' Disabling the tab control locks every round once the score is shown. After that, only
+        ' bt61 or the menu can end the game.
+        TabControl1.Enabled = False
+    End Sub
+
+    Private Sub bt61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt61.Click
+        Close()
+    End Sub
+End Class
