@@ -158,9 +158,8 @@ Public Class Form1Tests
         CheckRound(5)
         Dim f = Started()
         Dim row = Draw(f, 5)
-        DirectCast(Find(f, row(2)), RadioButton).Checked = True
         Assert.False(f.bt6.Enabled)
-        Click(f.bt51)
+        Answer(f, 5, row, True)
         Assert.True(f.bt6.Enabled)
     End Sub
 
