@@ -1,6 +1,6 @@
 Public Class Form1
 
-    Dim w, p As String
+    Dim w1, w2, w3, w4, p As String
     Dim a, b, c, d, f, s1, s2, s3, s4, s5, t, t1, sp As Integer
 
     ''' <summary>
@@ -30,6 +30,8 @@ Public Class Form1
         bt3.Enabled = True
         bt4.Enabled = True
         bt5.Enabled = True
+        ' A game starts once, so confirmed answers stay locked.
+        bt01.Enabled = False
         ' t and t1 are not reset here, so enabling the timer continues from the current count.
         Timer1.Enabled = True
     End Sub
@@ -60,29 +62,27 @@ Public Class Form1
             rb12.Text = "龜"
             rb13.Text = "箭"
             rb14.Text = "龜是沒有心的"
-            ' w is shared by all rounds and each round start overwrites it. Every hint label
-            ' therefore shows the hint of the round started most recently.
-            w = "與成語有關。"
+            w1 = "與成語有關。"
         ElseIf a = 2 Then
             lb1.Text = "一面打牌,一面捉象棋的高手。(猜中國歷史人物)"
             rb11.Text = "朱元璋"
             rb12.Text = "李煜"
             rb13.Text = "曹植"
             rb14.Text = "諸葛亮"
-            w = "打牌和捉象棋會點？"
+            w1 = "打牌和捉象棋會點？"
         Else
             lb1.Text = "小瑪和小亞都相信小何。(猜一河流名稱) "
             rb11.Text = "恆河"
             rb12.Text = "亞馬遜河"
             rb13.Text = "黃河"
             rb14.Text = "尼羅河"
-            w = "記唔記得喜瑪拉雅山？"
+            w1 = "記唔記得喜瑪拉雅山？"
         End If
 
     End Sub
 
     Private Sub lb11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb11.Click
-        lb11.Text = w
+        lb11.Text = w1
 
     End Sub
 
@@ -128,34 +128,34 @@ Public Class Form1
             rb22.Text = "嘈吵"
             rb23.Text = "潮爆"
             rb24.Text = "不用顧我們"
-            w = "在別人眼中，二胡是... ..."
+            w2 = "在別人眼中，二胡是... ..."
         ElseIf b = 2 Then
             lb2.Text = "濕水棉花 --"
             rb21.Text = "彈得起"
             rb22.Text = "冇得彈"
             rb23.Text = "飄得起"
             rb24.Text = "冇得頂"
-            w = "棉花濕左會... ..."
+            w2 = "棉花濕左會... ..."
         ElseIf b = 3 Then
             lb2.Text = "半天雲裏吊口袋 --"
             rb21.Text = "裝瘋"
             rb22.Text = "扮傻"
             rb23.Text = "下雨"
             rb24.Text = "冇暈"
-            w = "天空雲裏有... ..."
+            w2 = "天空雲裏有... ..."
         Else
             lb2.Text = "一頭栽到炭堆裏 --"
             rb21.Text = "自找苦吃"
             rb22.Text = "討好不了"
             rb23.Text = "走運了"
             rb24.Text = "霉到頂"
-            w = "炭，即是... ..."
+            w2 = "炭，即是... ..."
         End If
 
     End Sub
 
     Private Sub lb21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb21.Click
-        lb21.Text = w
+        lb21.Text = w2
 
     End Sub
 
@@ -193,21 +193,21 @@ Public Class Form1
         c = Int(4 * Rnd()) + 1
         If c = 1 Then
             lb3.Text = "千連田土連田。(猜一中文字)  "
-            w = "這是一個連體字。"
+            w3 = "這是一個連體字。"
         ElseIf c = 2 Then
             lb3.Text = "真丟人。(猜一中文字)"
-            w = "丟=失去?"
+            w3 = "丟=失去?"
         ElseIf c = 3 Then
             lb3.Text = "田中。(猜一中文字)"
-            w = "田的中央?"
+            w3 = "田的中央?"
         Else
             lb3.Text = "一點一橫長，兩人站中央，十字來墊底，非相也非將。(猜一中文字)"
-            w = "這在象棋中也有。"
+            w3 = "這在象棋中也有。"
         End If
     End Sub
 
     Private Sub lb31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb31.Click
-        lb31.Text = w
+        lb31.Text = w3
     End Sub
 
     Private Sub bt31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt31.Click
@@ -300,7 +300,8 @@ Public Class Form1
         rb54.Enabled = False
 
         MsgBox("答案已提交" & vbCr & "請到下一環節", MsgBoxStyle.OkOnly, "幫助")
-        ' bt6 starts disabled, so the result can be shown only after this round is confirmed.
+        ' bt6 starts disabled, so the result can be shown only after this round is confirmed or
+        ' the time runs out.
         bt6.Enabled = True
     End Sub
 
@@ -314,25 +315,25 @@ Public Class Form1
         d = Int(5 * Rnd()) + 1
         If d = 1 Then
             lb4.Text = "數字3在路上走呀走，翻了一個跟斗，又接著翻了一個。(猜一成語)  "
-            w = "重點是「翻」。"
+            w4 = "重點是「翻」。"
         ElseIf d = 2 Then
             lb4.Text = "聾。(猜一成語)"
-            w = "聾=聽不見?"
+            w4 = "聾=聽不見?"
         ElseIf d = 3 Then
             lb4.Text = "愚公之家。(猜一成語)"
-            w = "想起《愚公移山》。"
+            w4 = "想起《愚公移山》。"
         ElseIf d = 4 Then
             lb4.Text = "不考慮中間。(猜一成語)"
-            w = "不考慮中間，就是只考慮... ..."
+            w4 = "不考慮中間，就是只考慮... ..."
         Else
             lb4.Text = "廣東人唱京劇。(猜一成語)"
-            w = "聲音和聲調?"
+            w4 = "聲音和聲調?"
         End If
 
     End Sub
 
     Private Sub lb41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb41.Click
-        lb41.Text = w
+        lb41.Text = w4
     End Sub
 
     Private Sub bt41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt41.Click
@@ -401,6 +402,12 @@ Public Class Form1
             bt3.Enabled = False
             bt4.Enabled = False
             bt5.Enabled = False
+            bt11.Enabled = False
+            bt21.Enabled = False
+            bt31.Enabled = False
+            bt41.Enabled = False
+            bt51.Enabled = False
+            bt6.Enabled = True
             ' The timer is stopped before the modal box. While a MsgBox is open, the message loop
             ' still delivers Tick events, so a running timer would keep re-entering this branch.
             Timer1.Stop()

@@ -90,12 +90,14 @@ Public Class Form1Tests
     End Sub
 
     ' Round n scores 1 for the right answer and 0 for a wrong one, locks its answer on 確定 and
-    ' shows the hint of the question drawn on 提示.
+    ' shows the hint of the question drawn on 提示, even after another round has started.
     Private Sub CheckRound(n As Integer)
         For Each correct In {True, False}
             Dim f = Started()
             Dim row = Draw(f, n)
             If n < 5 Then
+                Draw(f, n Mod 4 + 1)
+                f.TabControl1.SelectedIndex = n - 1
                 Dim hint = Find(f, "lb" & n & "1")
                 Click(hint, "OnClick")
                 Assert.Equal(row(3), hint.Text)
@@ -131,6 +133,10 @@ Public Class Form1Tests
             Assert.True(Find(f, "bt" & n).Enabled)
             Assert.All(Answers(f, n), Sub(c) Assert.True(c.Enabled))
         Next
+        ' Once confirmed, an answer stays locked when 開始遊戲 is clicked again.
+        Answer(f, 1, Draw(f, 1), True)
+        Click(f.bt01)
+        Assert.All(Answers(f, 1), Sub(c) Assert.False(c.Enabled))
     End Sub
 
     <Fact>
@@ -184,6 +190,7 @@ Public Class Form1Tests
             Assert.All(Answers(f, n), Sub(c) Assert.False(c.Enabled))
         Next
         Assert.Equal("幫助:時間到", boxes.Single())
+        Assert.True(f.bt6.Enabled)
     End Sub
 
     <Fact>
