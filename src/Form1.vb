@@ -1,7 +1,7 @@
 Public Class Form1
 
     Dim w1, w2, w3, w4, p As String
-    Dim a, b, c, d, f, s1, s2, s3, s4, s5, t, t1, sp As Integer
+    Dim question1, question2, question3, question4, question5, s1, s2, s3, s4, s5, t, t1, sp As Integer
 
     ''' <summary>
     ''' Starts a game by showing the rounds, unlocking every answer control and starting the
@@ -41,8 +41,8 @@ Public Class Form1
     End Sub
 
     Private Sub bt1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt1.Click
-        ' Hiding bt1 means the question is drawn once per game, so a stays fixed until the confirm
-        ' click reads it.
+        ' Hiding bt1 means the question is drawn once per game, so question1 stays fixed until the
+        ' confirm click reads it.
         bt1.Visible = False
         bt11.Visible = True
         lb1.Visible = True
@@ -55,15 +55,15 @@ Public Class Form1
         Randomize()
         ' Int(n * Rnd()) + 1 gives a whole number from 1 to n. For example, Rnd = 0.99 gives
         ' Int(2.97) + 1 = 3. The branches below must cover exactly 1 to 3.
-        a = Int(3 * Rnd()) + 1
-        If a = 1 Then
+        question1 = Int(3 * Rnd()) + 1
+        If question1 = 1 Then
             lb1.Text = "烏龜的心長得像什麼?"
             rb11.Text = "人參"
             rb12.Text = "龜"
             rb13.Text = "箭"
             rb14.Text = "龜是沒有心的"
             w1 = "與成語有關。"
-        ElseIf a = 2 Then
+        ElseIf question1 = 2 Then
             lb1.Text = "一面打牌,一面捉象棋的高手。(猜中國歷史人物)"
             rb11.Text = "朱元璋"
             rb12.Text = "李煜"
@@ -89,14 +89,14 @@ Public Class Form1
     Private Sub bt11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt11.Click
         ' Each round scores 0 or 1, which keeps the total sp between 0 and 5.
         s1 = 0
-        ' The answer key is a = 1 → rb13, 2 → rb11, 3 → rb12. If an option text in bt1_Click
-        ' moves, this table must move with it.
-        If a = 1 And rb13.Checked = True Then
+        ' The answer key is question1 = 1 → rb13, 2 → rb11, 3 → rb12. If an option text in
+        ' bt1_Click moves, this table must move with it.
+        If question1 = 1 And rb13.Checked = True Then
             s1 = s1 + 1
 
-        ElseIf a = 2 And rb11.Checked = True Then
+        ElseIf question1 = 2 And rb11.Checked = True Then
             s1 = s1 + 1
-        ElseIf a = 3 And rb12.Checked = True Then
+        ElseIf question1 = 3 And rb12.Checked = True Then
             s1 = s1 + 1
         Else
             s1 = 0
@@ -121,22 +121,22 @@ Public Class Form1
         rb23.Visible = True
         rb24.Visible = True
         Randomize()
-        b = Int(4 * Rnd()) + 1
-        If b = 1 Then
+        question2 = Int(4 * Rnd()) + 1
+        If question2 = 1 Then
             lb2.Text = "潮州二胡 -- "
             rb21.Text = "自己顧自己"
             rb22.Text = "嘈吵"
             rb23.Text = "潮爆"
             rb24.Text = "不用顧我們"
             w2 = "在別人眼中，二胡是... ..."
-        ElseIf b = 2 Then
+        ElseIf question2 = 2 Then
             lb2.Text = "濕水棉花 --"
             rb21.Text = "彈得起"
             rb22.Text = "冇得彈"
             rb23.Text = "飄得起"
             rb24.Text = "冇得頂"
             w2 = "棉花濕左會... ..."
-        ElseIf b = 3 Then
+        ElseIf question2 = 3 Then
             lb2.Text = "半天雲裏吊口袋 --"
             rb21.Text = "裝瘋"
             rb22.Text = "扮傻"
@@ -161,14 +161,14 @@ Public Class Form1
 
     Private Sub bt21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt21.Click
         s2 = 0
-        ' The answer key is b = 1 and 3 → rb21, 2 → rb22, 4 → rb24.
-        If b = 1 And rb21.Checked = True Then
+        ' The answer key is question2 = 1 and 3 → rb21, 2 → rb22, 4 → rb24.
+        If question2 = 1 And rb21.Checked = True Then
             s2 = s2 + 1
-        ElseIf b = 2 And rb22.Checked = True Then
+        ElseIf question2 = 2 And rb22.Checked = True Then
             s2 = s2 + 1
-        ElseIf b = 3 And rb21.Checked = True Then
+        ElseIf question2 = 3 And rb21.Checked = True Then
             s2 = s2 + 1
-        ElseIf b = 4 And rb24.Checked = True Then
+        ElseIf question2 = 4 And rb24.Checked = True Then
             s2 = s2 + 1
         Else
             s2 = 0
@@ -190,14 +190,14 @@ Public Class Form1
         lb31.Visible = True
         tb3.Visible = True
         Randomize()
-        c = Int(4 * Rnd()) + 1
-        If c = 1 Then
+        question3 = Int(4 * Rnd()) + 1
+        If question3 = 1 Then
             lb3.Text = "千連田土連田。(猜一中文字)  "
             w3 = "這是一個連體字。"
-        ElseIf c = 2 Then
+        ElseIf question3 = 2 Then
             lb3.Text = "真丟人。(猜一中文字)"
             w3 = "丟=失去?"
-        ElseIf c = 3 Then
+        ElseIf question3 = 3 Then
             lb3.Text = "田中。(猜一中文字)"
             w3 = "田的中央?"
         Else
@@ -215,13 +215,13 @@ Public Class Form1
 
         ' This is an exact string match. tb3 is multiline, so a trailing line break or space makes
         ' the answer count as wrong.
-        If c = 1 And tb3.Text = "重" Then
+        If question3 = 1 And tb3.Text = "重" Then
             s3 = s3 + 1
-        ElseIf c = 2 And tb3.Text = "直" Then
+        ElseIf question3 = 2 And tb3.Text = "直" Then
             s3 = s3 + 1
-        ElseIf c = 3 And tb3.Text = "十" Then
+        ElseIf question3 = 3 And tb3.Text = "十" Then
             s3 = s3 + 1
-        ElseIf c = 4 And tb3.Text = "卒" Then
+        ElseIf question3 = 4 And tb3.Text = "卒" Then
             s3 = s3 + 1
         Else
             s3 = 0
@@ -241,26 +241,26 @@ Public Class Form1
         rb53.Visible = True
         rb54.Visible = True
         Randomize()
-        f = Int(5 * Rnd()) + 1
-        If f = 1 Then
+        question5 = Int(5 * Rnd()) + 1
+        If question5 = 1 Then
             lb5.Text = "一對天竺鼠每兩個月生一對小天竺鼠，那麼一隻天竺鼠每四個月可以生幾隻天竺鼠？ "
             rb51.Text = "0隻"
             rb52.Text = "2隻"
             rb53.Text = "4隻"
             rb54.Text = "8隻"
-        ElseIf f = 2 Then
+        ElseIf question5 = 2 Then
             lb5.Text = "工人在前院挖了一個大洞，長四公尺、寬三公尺、深三公尺，那麼裡面有多少立方公尺的土？"
             rb51.Text = "36立方公尺"
             rb52.Text = "12立方公尺"
             rb53.Text = "9立方公尺"
             rb54.Text = "0立方公尺"
-        ElseIf f = 3 Then
+        ElseIf question5 = 3 Then
             lb5.Text = "中國人吃的飯多還是日本人吃的飯多？"
             rb51.Text = "日本人"
             rb52.Text = "中國人"
             rb53.Text = "都一樣"
             rb54.Text = "不知道"
-        ElseIf f = 4 Then
+        ElseIf question5 = 4 Then
             lb5.Text = "中國古代封建帝王往往有自己的「年號」，下列那個是正確的年號？"
             rb51.Text = "秦始皇"
             rb52.Text = "明太祖"
@@ -279,16 +279,16 @@ Public Class Form1
 
     Private Sub bt51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt51.Click
         s5 = 0
-        ' The answer key is f = 1 and 5 → rb51, 2 → rb54, 3 → rb52, 4 → rb53.
-        If f = 1 And rb51.Checked = True Then
+        ' The answer key is question5 = 1 and 5 → rb51, 2 → rb54, 3 → rb52, 4 → rb53.
+        If question5 = 1 And rb51.Checked = True Then
             s5 = s5 + 1
-        ElseIf f = 2 And rb54.Checked = True Then
+        ElseIf question5 = 2 And rb54.Checked = True Then
             s5 = s5 + 1
-        ElseIf f = 3 And rb52.Checked = True Then
+        ElseIf question5 = 3 And rb52.Checked = True Then
             s5 = s5 + 1
-        ElseIf f = 4 And rb53.Checked = True Then
+        ElseIf question5 = 4 And rb53.Checked = True Then
             s5 = s5 + 1
-        ElseIf f = 5 And rb51.Checked = True Then
+        ElseIf question5 = 5 And rb51.Checked = True Then
             s5 = s5 + 1
         Else
             s5 = 0
@@ -312,17 +312,17 @@ Public Class Form1
         lb41.Visible = True
         tb4.Visible = True
         Randomize()
-        d = Int(5 * Rnd()) + 1
-        If d = 1 Then
+        question4 = Int(5 * Rnd()) + 1
+        If question4 = 1 Then
             lb4.Text = "數字3在路上走呀走，翻了一個跟斗，又接著翻了一個。(猜一成語)  "
             w4 = "重點是「翻」。"
-        ElseIf d = 2 Then
+        ElseIf question4 = 2 Then
             lb4.Text = "聾。(猜一成語)"
             w4 = "聾=聽不見?"
-        ElseIf d = 3 Then
+        ElseIf question4 = 3 Then
             lb4.Text = "愚公之家。(猜一成語)"
             w4 = "想起《愚公移山》。"
-        ElseIf d = 4 Then
+        ElseIf question4 = 4 Then
             lb4.Text = "不考慮中間。(猜一成語)"
             w4 = "不考慮中間，就是只考慮... ..."
         Else
@@ -341,15 +341,15 @@ Public Class Form1
 
         ' This uses the same exact match as round three, so the idiom must be typed with no extra
         ' spaces or line breaks.
-        If d = 1 And tb4.Text = "三番兩次" Then
+        If question4 = 1 And tb4.Text = "三番兩次" Then
             s4 = s4 + 1
-        ElseIf d = 2 And tb4.Text = "充耳不聞" Then
+        ElseIf question4 = 2 And tb4.Text = "充耳不聞" Then
             s4 = s4 + 1
-        ElseIf d = 3 And tb4.Text = "開門見山" Then
+        ElseIf question4 = 3 And tb4.Text = "開門見山" Then
             s4 = s4 + 1
-        ElseIf d = 4 And tb4.Text = "瞻前顧後" Then
+        ElseIf question4 = 4 And tb4.Text = "瞻前顧後" Then
             s4 = s4 + 1
-        ElseIf d = 5 And tb4.Text = "南腔北調" Then
+        ElseIf question4 = 5 And tb4.Text = "南腔北調" Then
             s4 = s4 + 1
         Else
             s4 = 0
