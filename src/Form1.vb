@@ -1,6 +1,6 @@
 Public Class Form1
 
-    Dim w1, w2, w3, w4, p As String
+    Dim hint1, hint2, hint3, hint4, p As String
     Dim question1, question2, question3, question4, question5, s1, s2, s3, s4, s5, t, t1, sp As Integer
 
     ''' <summary>
@@ -62,27 +62,27 @@ Public Class Form1
             rb12.Text = "龜"
             rb13.Text = "箭"
             rb14.Text = "龜是沒有心的"
-            w1 = "與成語有關。"
+            hint1 = "與成語有關。"
         ElseIf question1 = 2 Then
             lb1.Text = "一面打牌,一面捉象棋的高手。(猜中國歷史人物)"
             rb11.Text = "朱元璋"
             rb12.Text = "李煜"
             rb13.Text = "曹植"
             rb14.Text = "諸葛亮"
-            w1 = "打牌和捉象棋會點？"
+            hint1 = "打牌和捉象棋會點？"
         Else
             lb1.Text = "小瑪和小亞都相信小何。(猜一河流名稱) "
             rb11.Text = "恆河"
             rb12.Text = "亞馬遜河"
             rb13.Text = "黃河"
             rb14.Text = "尼羅河"
-            w1 = "記唔記得喜瑪拉雅山？"
+            hint1 = "記唔記得喜瑪拉雅山？"
         End If
 
     End Sub
 
     Private Sub lb11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb11.Click
-        lb11.Text = w1
+        lb11.Text = hint1
 
     End Sub
 
@@ -128,34 +128,34 @@ Public Class Form1
             rb22.Text = "嘈吵"
             rb23.Text = "潮爆"
             rb24.Text = "不用顧我們"
-            w2 = "在別人眼中，二胡是... ..."
+            hint2 = "在別人眼中，二胡是... ..."
         ElseIf question2 = 2 Then
             lb2.Text = "濕水棉花 --"
             rb21.Text = "彈得起"
             rb22.Text = "冇得彈"
             rb23.Text = "飄得起"
             rb24.Text = "冇得頂"
-            w2 = "棉花濕左會... ..."
+            hint2 = "棉花濕左會... ..."
         ElseIf question2 = 3 Then
             lb2.Text = "半天雲裏吊口袋 --"
             rb21.Text = "裝瘋"
             rb22.Text = "扮傻"
             rb23.Text = "下雨"
             rb24.Text = "冇暈"
-            w2 = "天空雲裏有... ..."
+            hint2 = "天空雲裏有... ..."
         Else
             lb2.Text = "一頭栽到炭堆裏 --"
             rb21.Text = "自找苦吃"
             rb22.Text = "討好不了"
             rb23.Text = "走運了"
             rb24.Text = "霉到頂"
-            w2 = "炭，即是... ..."
+            hint2 = "炭，即是... ..."
         End If
 
     End Sub
 
     Private Sub lb21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb21.Click
-        lb21.Text = w2
+        lb21.Text = hint2
 
     End Sub
 
@@ -193,21 +193,21 @@ Public Class Form1
         question3 = Int(4 * Rnd()) + 1
         If question3 = 1 Then
             lb3.Text = "千連田土連田。(猜一中文字)  "
-            w3 = "這是一個連體字。"
+            hint3 = "這是一個連體字。"
         ElseIf question3 = 2 Then
             lb3.Text = "真丟人。(猜一中文字)"
-            w3 = "丟=失去?"
+            hint3 = "丟=失去?"
         ElseIf question3 = 3 Then
             lb3.Text = "田中。(猜一中文字)"
-            w3 = "田的中央?"
+            hint3 = "田的中央?"
         Else
             lb3.Text = "一點一橫長，兩人站中央，十字來墊底，非相也非將。(猜一中文字)"
-            w3 = "這在象棋中也有。"
+            hint3 = "這在象棋中也有。"
         End If
     End Sub
 
     Private Sub lb31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb31.Click
-        lb31.Text = w3
+        lb31.Text = hint3
     End Sub
 
     Private Sub bt31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt31.Click
@@ -315,25 +315,25 @@ Public Class Form1
         question4 = Int(5 * Rnd()) + 1
         If question4 = 1 Then
             lb4.Text = "數字3在路上走呀走，翻了一個跟斗，又接著翻了一個。(猜一成語)  "
-            w4 = "重點是「翻」。"
+            hint4 = "重點是「翻」。"
         ElseIf question4 = 2 Then
             lb4.Text = "聾。(猜一成語)"
-            w4 = "聾=聽不見?"
+            hint4 = "聾=聽不見?"
         ElseIf question4 = 3 Then
             lb4.Text = "愚公之家。(猜一成語)"
-            w4 = "想起《愚公移山》。"
+            hint4 = "想起《愚公移山》。"
         ElseIf question4 = 4 Then
             lb4.Text = "不考慮中間。(猜一成語)"
-            w4 = "不考慮中間，就是只考慮... ..."
+            hint4 = "不考慮中間，就是只考慮... ..."
         Else
             lb4.Text = "廣東人唱京劇。(猜一成語)"
-            w4 = "聲音和聲調?"
+            hint4 = "聲音和聲調?"
         End If
 
     End Sub
 
     Private Sub lb41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lb41.Click
-        lb41.Text = w4
+        lb41.Text = hint4
     End Sub
 
     Private Sub bt41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt41.Click
