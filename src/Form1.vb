@@ -1,7 +1,7 @@
 Public Class Form1
 
     Dim hint1, hint2, hint3, hint4, p As String
-    Dim question1, question2, question3, question4, question5, s1, s2, s3, s4, s5, t, t1, sp As Integer
+    Dim question1, question2, question3, question4, question5, s1, s2, s3, s4, s5, seconds, minutes, sp As Integer
 
     ''' <summary>
     ''' Starts a game by showing the rounds, unlocking every answer control and starting the
@@ -32,7 +32,8 @@ Public Class Form1
         bt5.Enabled = True
         ' A game starts once, so confirmed answers stay locked.
         bt01.Enabled = False
-        ' t and t1 are not reset here, so enabling the timer continues from the current count.
+        ' seconds and minutes are not reset here, so enabling the timer continues from the
+        ' current count.
         Timer1.Enabled = True
     End Sub
 
@@ -372,17 +373,17 @@ Public Class Form1
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Both labels show the count before it is incremented, so the display runs one second
-        ' behind t.
-        Label0.Text = t1
-        Label01.Text = t
-        t = t + 1
-        ' The time-out check is an ElseIf, so it runs only on a tick where t did not just wrap.
-        ' Ticks 60 and 120 wrap t to 0 and raise t1 to 1 and then 2. Tick 121 moves t to 1 and
-        ' ends the game, about 121 seconds after the start.
-        If t = 60 Then
-            t = 0
-            t1 = t1 + 1
-        ElseIf t1 = 2 Then
+        ' behind seconds.
+        Label0.Text = minutes
+        Label01.Text = seconds
+        seconds = seconds + 1
+        ' The time-out check is an ElseIf, so it runs only on a tick where seconds did not just
+        ' wrap. Ticks 60 and 120 wrap seconds to 0 and raise minutes to 1 and then 2. Tick 121
+        ' moves seconds to 1 and ends the game, about 121 seconds after the start.
+        If seconds = 60 Then
+            seconds = 0
+            minutes = minutes + 1
+        ElseIf minutes = 2 Then
             rb11.Enabled = False
             rb12.Enabled = False
             rb13.Enabled = False
