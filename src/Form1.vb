@@ -1,7 +1,7 @@
 Public Class Form1
 
-    Dim hint1, hint2, hint3, hint4, p As String
-    Dim question1, question2, question3, question4, question5, s1, s2, s3, s4, s5, seconds, minutes, sp As Integer
+    Dim hint1, hint2, hint3, hint4, comment As String
+    Dim question1, question2, question3, question4, question5, s1, s2, s3, s4, s5, seconds, minutes, total As Integer
 
     ''' <summary>
     ''' Starts a game by showing the rounds, unlocking every answer control and starting the
@@ -88,7 +88,7 @@ Public Class Form1
     End Sub
 
     Private Sub bt11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt11.Click
-        ' Each round scores 0 or 1, which keeps the total sp between 0 and 5.
+        ' Each round scores 0 or 1, which keeps the total between 0 and 5.
         s1 = 0
         ' The answer key is question1 = 1 → rb13, 2 → rb11, 3 → rb12. If an option text in
         ' bt1_Click moves, this table must move with it.
@@ -421,22 +421,22 @@ Public Class Form1
         ' Stopping first keeps the clock from ticking, or timing out, while the score box is open.
         Timer1.Stop()
         ' A round that was never confirmed adds its default score of 0. For example, rounds 1, 3
-        ' and 5 right gives sp = 3.
-        sp = s1 + s2 + s3 + s4 + s5
-        If sp = 0 Then
-            p = "你的運氣和智力都不太好，請再接再厲！"
-        ElseIf sp = 1 Then
-            p = "你有少少運氣，希望下一次能做得更好！"
-        ElseIf sp = 2 Then
-            p = "你運氣和智力都有，但仍是不足，請再加把勁！"
-        ElseIf sp = 3 Then
-            p = "你的運氣和智力都不錯，請向高分邁進！"
-        ElseIf sp = 4 Then
-            p = "離勝利只有一步之遙，你還欠缺少少運氣，請加油！"
+        ' and 5 right gives total = 3.
+        total = s1 + s2 + s3 + s4 + s5
+        If total = 0 Then
+            comment = "你的運氣和智力都不太好，請再接再厲！"
+        ElseIf total = 1 Then
+            comment = "你有少少運氣，希望下一次能做得更好！"
+        ElseIf total = 2 Then
+            comment = "你運氣和智力都有，但仍是不足，請再加把勁！"
+        ElseIf total = 3 Then
+            comment = "你的運氣和智力都不錯，請向高分邁進！"
+        ElseIf total = 4 Then
+            comment = "離勝利只有一步之遙，你還欠缺少少運氣，請加油！"
         Else
-            p = "恭喜你獲得滿分，但請不要自滿，期待你更上一層樓！！！"
+            comment = "恭喜你獲得滿分，但請不要自滿，期待你更上一層樓！！！"
         End If
-        MsgBox("你答對了" & sp & "題" & vbCr & p, MsgBoxStyle.OkOnly, "成績")
+        MsgBox("你答對了" & total & "題" & vbCr & comment, MsgBoxStyle.OkOnly, "成績")
         bt61.Visible = True
         bt01.Enabled = False
         ' Disabling the tab control locks every round once the score is shown. After that, only
