@@ -1,7 +1,7 @@
 Public Class Form1
 
     Dim hint1, hint2, hint3, hint4, comment As String
-    Dim question1, question2, question3, question4, question5, s1, s2, s3, s4, s5, seconds, minutes, total As Integer
+    Dim question1, question2, question3, question4, question5, score1, score2, score3, score4, score5, seconds, minutes, total As Integer
 
     ''' <summary>
     ''' Starts a game by showing the rounds, unlocking every answer control and starting the
@@ -89,20 +89,20 @@ Public Class Form1
 
     Private Sub bt11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt11.Click
         ' Each round scores 0 or 1, which keeps the total between 0 and 5.
-        s1 = 0
+        score1 = 0
         ' The answer key is question1 = 1 → rb13, 2 → rb11, 3 → rb12. If an option text in
         ' bt1_Click moves, this table must move with it.
         If question1 = 1 And rb13.Checked = True Then
-            s1 = s1 + 1
+            score1 = score1 + 1
 
         ElseIf question1 = 2 And rb11.Checked = True Then
-            s1 = s1 + 1
+            score1 = score1 + 1
         ElseIf question1 = 3 And rb12.Checked = True Then
-            s1 = s1 + 1
+            score1 = score1 + 1
         Else
-            s1 = 0
+            score1 = 0
         End If
-        Label1.Text = s1
+        Label1.Text = score1
         rb11.Enabled = False
         rb12.Enabled = False
         rb13.Enabled = False
@@ -161,20 +161,20 @@ Public Class Form1
     End Sub
 
     Private Sub bt21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt21.Click
-        s2 = 0
+        score2 = 0
         ' The answer key is question2 = 1 and 3 → rb21, 2 → rb22, 4 → rb24.
         If question2 = 1 And rb21.Checked = True Then
-            s2 = s2 + 1
+            score2 = score2 + 1
         ElseIf question2 = 2 And rb22.Checked = True Then
-            s2 = s2 + 1
+            score2 = score2 + 1
         ElseIf question2 = 3 And rb21.Checked = True Then
-            s2 = s2 + 1
+            score2 = score2 + 1
         ElseIf question2 = 4 And rb24.Checked = True Then
-            s2 = s2 + 1
+            score2 = score2 + 1
         Else
-            s2 = 0
+            score2 = 0
         End If
-        Label2.Text = s2
+        Label2.Text = score2
         rb21.Enabled = False
         rb22.Enabled = False
         rb23.Enabled = False
@@ -212,22 +212,22 @@ Public Class Form1
     End Sub
 
     Private Sub bt31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt31.Click
-        s3 = 0
+        score3 = 0
 
         ' This is an exact string match. tb3 is multiline, so a trailing line break or space makes
         ' the answer count as wrong.
         If question3 = 1 And tb3.Text = "重" Then
-            s3 = s3 + 1
+            score3 = score3 + 1
         ElseIf question3 = 2 And tb3.Text = "直" Then
-            s3 = s3 + 1
+            score3 = score3 + 1
         ElseIf question3 = 3 And tb3.Text = "十" Then
-            s3 = s3 + 1
+            score3 = score3 + 1
         ElseIf question3 = 4 And tb3.Text = "卒" Then
-            s3 = s3 + 1
+            score3 = score3 + 1
         Else
-            s3 = 0
+            score3 = 0
         End If
-        Label3.Text = s3
+        Label3.Text = score3
         tb3.Enabled = False
 
         MsgBox("答案已提交" & vbCr & "請到下一環節", MsgBoxStyle.OkOnly, "幫助")
@@ -279,22 +279,22 @@ Public Class Form1
     End Sub
 
     Private Sub bt51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt51.Click
-        s5 = 0
+        score5 = 0
         ' The answer key is question5 = 1 and 5 → rb51, 2 → rb54, 3 → rb52, 4 → rb53.
         If question5 = 1 And rb51.Checked = True Then
-            s5 = s5 + 1
+            score5 = score5 + 1
         ElseIf question5 = 2 And rb54.Checked = True Then
-            s5 = s5 + 1
+            score5 = score5 + 1
         ElseIf question5 = 3 And rb52.Checked = True Then
-            s5 = s5 + 1
+            score5 = score5 + 1
         ElseIf question5 = 4 And rb53.Checked = True Then
-            s5 = s5 + 1
+            score5 = score5 + 1
         ElseIf question5 = 5 And rb51.Checked = True Then
-            s5 = s5 + 1
+            score5 = score5 + 1
         Else
-            s5 = 0
+            score5 = 0
         End If
-        Label5.Text = s5
+        Label5.Text = score5
         rb51.Enabled = False
         rb52.Enabled = False
         rb53.Enabled = False
@@ -338,24 +338,24 @@ Public Class Form1
     End Sub
 
     Private Sub bt41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt41.Click
-        s4 = 0
+        score4 = 0
 
         ' This uses the same exact match as round three, so the idiom must be typed with no extra
         ' spaces or line breaks.
         If question4 = 1 And tb4.Text = "三番兩次" Then
-            s4 = s4 + 1
+            score4 = score4 + 1
         ElseIf question4 = 2 And tb4.Text = "充耳不聞" Then
-            s4 = s4 + 1
+            score4 = score4 + 1
         ElseIf question4 = 3 And tb4.Text = "開門見山" Then
-            s4 = s4 + 1
+            score4 = score4 + 1
         ElseIf question4 = 4 And tb4.Text = "瞻前顧後" Then
-            s4 = s4 + 1
+            score4 = score4 + 1
         ElseIf question4 = 5 And tb4.Text = "南腔北調" Then
-            s4 = s4 + 1
+            score4 = score4 + 1
         Else
-            s4 = 0
+            score4 = 0
         End If
-        Label4.Text = s4
+        Label4.Text = score4
         tb4.Enabled = False
 
         MsgBox("答案已提交" & vbCr & "請到下一環節", MsgBoxStyle.OkOnly, "幫助")
@@ -422,7 +422,7 @@ Public Class Form1
         Timer1.Stop()
         ' A round that was never confirmed adds its default score of 0. For example, rounds 1, 3
         ' and 5 right gives total = 3.
-        total = s1 + s2 + s3 + s4 + s5
+        total = score1 + score2 + score3 + score4 + score5
         If total = 0 Then
             comment = "你的運氣和智力都不太好，請再接再厲！"
         ElseIf total = 1 Then
